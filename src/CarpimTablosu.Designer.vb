@@ -445,6 +445,7 @@ Partial Class CarpimTablosu
         '
         'NotifyIcon1
         '
+        Me.NotifyIcon1.Icon = Me.Icon
         Me.NotifyIcon1.Text = "Çarpma Tablosu"
         Me.NotifyIcon1.Visible = True
         '

@@ -215,7 +215,7 @@ devam:
         Me.WindowState = FormWindowState.Normal
 
     End Sub
-    Private Sub CarpimTablosu_Paint(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub CarpimTablosu_Paint(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Resize
         If Me.WindowState = FormWindowState.Minimized Then
             Me.Hide()
         End If
