@@ -18,7 +18,7 @@ Partial Class CarpimTablosu
         Me.Timer1 = New System.Windows.Forms.Timer(Me.components)
         Me.GroupBox1 = New System.Windows.Forms.GroupBox
         Me.Label5 = New System.Windows.Forms.Label
-        Me.BekleNud = New System.Windows.Forms.NumericUpDown
+        Me.HizNud = New System.Windows.Forms.NumericUpDown
         Me.GroupBox2 = New System.Windows.Forms.GroupBox
         Me.DurdurButonu = New System.Windows.Forms.Button
         Me.BaslaButonu = New System.Windows.Forms.Button
@@ -48,7 +48,7 @@ Partial Class CarpimTablosu
         Me.RandomRadio = New System.Windows.Forms.RadioButton
         Me.GroupBox6 = New System.Windows.Forms.GroupBox
         Me.Label1 = New System.Windows.Forms.Label
-        Me.Zorluk_Numeric = New System.Windows.Forms.NumericUpDown
+        Me.BeklemeNud = New System.Windows.Forms.NumericUpDown
         Me.FontDialog1 = New System.Windows.Forms.FontDialog
         Me.ColorDialog1 = New System.Windows.Forms.ColorDialog
         Me.GroupBox7 = New System.Windows.Forms.GroupBox
@@ -64,13 +64,13 @@ Partial Class CarpimTablosu
         Me.GroupBox9 = New System.Windows.Forms.GroupBox
         Me.Label2 = New System.Windows.Forms.Label
         Me.GroupBox1.SuspendLayout()
-        CType(Me.BekleNud, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.HizNud, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.GroupBox2.SuspendLayout()
         Me.GroupBox3.SuspendLayout()
         Me.GroupBox4.SuspendLayout()
         Me.GroupBox5.SuspendLayout()
         Me.GroupBox6.SuspendLayout()
-        CType(Me.Zorluk_Numeric, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.BeklemeNud, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.GroupBox7.SuspendLayout()
         Me.MenuStrip1.SuspendLayout()
         Me.StatusStrip1.SuspendLayout()
@@ -83,7 +83,7 @@ Partial Class CarpimTablosu
         'GroupBox1
         '
         Me.GroupBox1.Controls.Add(Me.Label5)
-        Me.GroupBox1.Controls.Add(Me.BekleNud)
+        Me.GroupBox1.Controls.Add(Me.HizNud)
         Me.GroupBox1.Location = New System.Drawing.Point(343, 28)
         Me.GroupBox1.Name = "GroupBox1"
         Me.GroupBox1.Size = New System.Drawing.Size(152, 56)
@@ -100,19 +100,19 @@ Partial Class CarpimTablosu
         Me.Label5.TabIndex = 1
         Me.Label5.Text = "Saniyede"
         '
-        'BekleNud
+        'HizNud
         '
-        Me.BekleNud.BackColor = System.Drawing.Color.White
-        Me.BekleNud.Increment = New Decimal(New Integer() {10, 0, 0, 0})
-        Me.BekleNud.Location = New System.Drawing.Point(15, 21)
-        Me.BekleNud.Maximum = New Decimal(New Integer() {1900, 0, 0, 0})
-        Me.BekleNud.Minimum = New Decimal(New Integer() {10, 0, 0, 0})
-        Me.BekleNud.Name = "BekleNud"
-        Me.BekleNud.ReadOnly = True
-        Me.BekleNud.Size = New System.Drawing.Size(54, 20)
-        Me.BekleNud.TabIndex = 17
-        Me.BekleNud.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
-        Me.BekleNud.Value = New Decimal(New Integer() {200, 0, 0, 0})
+        Me.HizNud.BackColor = System.Drawing.Color.White
+        Me.HizNud.Increment = New Decimal(New Integer() {10, 0, 0, 0})
+        Me.HizNud.Location = New System.Drawing.Point(15, 21)
+        Me.HizNud.Maximum = New Decimal(New Integer() {1900, 0, 0, 0})
+        Me.HizNud.Minimum = New Decimal(New Integer() {10, 0, 0, 0})
+        Me.HizNud.Name = "HizNud"
+        Me.HizNud.ReadOnly = True
+        Me.HizNud.Size = New System.Drawing.Size(54, 20)
+        Me.HizNud.TabIndex = 17
+        Me.HizNud.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        Me.HizNud.Value = New Decimal(New Integer() {200, 0, 0, 0})
         '
         'GroupBox2
         '
@@ -383,7 +383,7 @@ Partial Class CarpimTablosu
         'GroupBox6
         '
         Me.GroupBox6.Controls.Add(Me.Label1)
-        Me.GroupBox6.Controls.Add(Me.Zorluk_Numeric)
+        Me.GroupBox6.Controls.Add(Me.BeklemeNud)
         Me.GroupBox6.Location = New System.Drawing.Point(501, 28)
         Me.GroupBox6.Name = "GroupBox6"
         Me.GroupBox6.Size = New System.Drawing.Size(156, 56)
@@ -400,18 +400,18 @@ Partial Class CarpimTablosu
         Me.Label1.TabIndex = 2
         Me.Label1.Text = "Saniye"
         '
-        'Zorluk_Numeric
+        'BeklemeNud
         '
-        Me.Zorluk_Numeric.BackColor = System.Drawing.Color.White
-        Me.Zorluk_Numeric.Location = New System.Drawing.Point(17, 21)
-        Me.Zorluk_Numeric.Maximum = New Decimal(New Integer() {1000, 0, 0, 0})
-        Me.Zorluk_Numeric.Minimum = New Decimal(New Integer() {2, 0, 0, 0})
-        Me.Zorluk_Numeric.Name = "Zorluk_Numeric"
-        Me.Zorluk_Numeric.ReadOnly = True
-        Me.Zorluk_Numeric.Size = New System.Drawing.Size(54, 20)
-        Me.Zorluk_Numeric.TabIndex = 18
-        Me.Zorluk_Numeric.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
-        Me.Zorluk_Numeric.Value = New Decimal(New Integer() {2, 0, 0, 0})
+        Me.BeklemeNud.BackColor = System.Drawing.Color.White
+        Me.BeklemeNud.Location = New System.Drawing.Point(17, 21)
+        Me.BeklemeNud.Maximum = New Decimal(New Integer() {1000, 0, 0, 0})
+        Me.BeklemeNud.Minimum = New Decimal(New Integer() {2, 0, 0, 0})
+        Me.BeklemeNud.Name = "BeklemeNud"
+        Me.BeklemeNud.ReadOnly = True
+        Me.BeklemeNud.Size = New System.Drawing.Size(54, 20)
+        Me.BeklemeNud.TabIndex = 18
+        Me.BeklemeNud.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        Me.BeklemeNud.Value = New Decimal(New Integer() {2, 0, 0, 0})
         '
         'FontDialog1
         '
@@ -541,7 +541,7 @@ Partial Class CarpimTablosu
         Me.Text = "Çarpma Tablosu"
         Me.GroupBox1.ResumeLayout(False)
         Me.GroupBox1.PerformLayout()
-        CType(Me.BekleNud, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.HizNud, System.ComponentModel.ISupportInitialize).EndInit()
         Me.GroupBox2.ResumeLayout(False)
         Me.GroupBox3.ResumeLayout(False)
         Me.GroupBox4.ResumeLayout(False)
@@ -549,7 +549,7 @@ Partial Class CarpimTablosu
         Me.GroupBox5.PerformLayout()
         Me.GroupBox6.ResumeLayout(False)
         Me.GroupBox6.PerformLayout()
-        CType(Me.Zorluk_Numeric, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.BeklemeNud, System.ComponentModel.ISupportInitialize).EndInit()
         Me.GroupBox7.ResumeLayout(False)
         Me.GroupBox7.PerformLayout()
         Me.MenuStrip1.ResumeLayout(False)
@@ -570,7 +570,7 @@ Partial Class CarpimTablosu
     Friend WithEvents GroupBox3 As System.Windows.Forms.GroupBox
     Friend WithEvents Timer2 As System.Windows.Forms.Timer
     Friend WithEvents Label5 As System.Windows.Forms.Label
-    Friend WithEvents BekleNud As System.Windows.Forms.NumericUpDown
+    Friend WithEvents HizNud As System.Windows.Forms.NumericUpDown
     Friend WithEvents GroupBox4 As System.Windows.Forms.GroupBox
     Friend WithEvents GroupBox5 As System.Windows.Forms.GroupBox
     Friend WithEvents AltaRadio As System.Windows.Forms.RadioButton
@@ -578,7 +578,7 @@ Partial Class CarpimTablosu
     Friend WithEvents RandomRadio As System.Windows.Forms.RadioButton
     Friend WithEvents GroupBox6 As System.Windows.Forms.GroupBox
     Friend WithEvents Label1 As System.Windows.Forms.Label
-    Friend WithEvents Zorluk_Numeric As System.Windows.Forms.NumericUpDown
+    Friend WithEvents BeklemeNud As System.Windows.Forms.NumericUpDown
     Friend WithEvents FontDialog1 As System.Windows.Forms.FontDialog
     Friend WithEvents FontBtn As System.Windows.Forms.Button
     Friend WithEvents ColorBtn As System.Windows.Forms.Button

@@ -36,7 +36,7 @@ Public Class CarpimTablosu
     Dim MesajlarinSayisi, Sayac As Integer
 
     ''' <summary>
-    ''' Timer1 runs once per product: it turns itself off and hides the pop-up after the BekleNud
+    ''' Timer1 runs once per product: it turns itself off and hides the pop-up after the HizNud
     ''' delay.
     ''' </summary>
     Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
@@ -97,11 +97,11 @@ Public Class CarpimTablosu
         For Sayac = Sayac To Sayac
             MesajForm.MesajTexto.Text = ""
             If MesajlarinSayisi > 0 Then
-                ' BekleNud is in milliseconds (10 to 1900), Zorluk_Numeric in seconds (2 to 1000,
+                ' HizNud is in milliseconds (10 to 1900), BeklemeNud in seconds (2 to 1000,
                 ' so 2000 to 1,000,000 ms). New intervals apply from the next tick, so the first
                 ' tick still uses the interval already set (200 at first).
-                Timer1.Interval = CInt(BekleNud.Value)
-                Timer2.Interval = CInt(Zorluk_Numeric.Value * 1000)
+                Timer1.Interval = CInt(HizNud.Value)
+                Timer2.Interval = CInt(BeklemeNud.Value * 1000)
                 MesajForm.MesajTexto.Text = Mesajlar.Item(Sayac).ToString
                 MesajForm.MesajTexto.Font = FontDialog1.Font
                 MesajForm.MesajTexto.ForeColor = ColorDialog1.Color

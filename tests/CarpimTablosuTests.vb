@@ -54,8 +54,8 @@ Public Class CarpimTablosuTests
         Pencere.UcuncuKutu.SetItemChecked(0, True)
         Pencere.Besinci.SetItemChecked(0, True)
         Pencere.Onuncu.SetItemChecked(14, True)
-        Pencere.BekleNud.Value = 500
-        Pencere.Zorluk_Numeric.Value = 3
+        Pencere.HizNud.Value = 500
+        Pencere.BeklemeNud.Value = 3
         Pencere.BaslaButonu.PerformClick()
         Assert.False(Pencere.GroupBox3.Enabled)
         Assert.False(Pencere.FontBtn.Enabled)
