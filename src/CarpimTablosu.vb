@@ -106,14 +106,14 @@ Public Class CarpimTablosu
                 MesajForm.MesajTexto.Font = FontDialog1.Font
                 MesajForm.MesajTexto.ForeColor = ColorDialog1.Color
 
-                Dim Tamam_1, Tamam_2 As Integer
-                Tamam_1 = (Screen.PrimaryScreen.Bounds.Width - MesajForm.MesajTexto.Size.Width)
-                Tamam_2 = (Screen.PrimaryScreen.Bounds.Height - MesajForm.MesajTexto.Size.Height)
+                Dim SolSinir, TepeSinir As Integer
+                SolSinir = (Screen.PrimaryScreen.Bounds.Width - MesajForm.MesajTexto.Size.Width)
+                TepeSinir = (Screen.PrimaryScreen.Bounds.Height - MesajForm.MesajTexto.Size.Height)
 
                 ' Clamping keeps the upper bound of Random.Next from going negative, which would
                 ' throw when the label is wider or taller than the screen.
-                If Tamam_1 < 0 Then Tamam_1 = 1
-                If Tamam_2 < 0 Then Tamam_2 = 1
+                If SolSinir < 0 Then SolSinir = 1
+                If TepeSinir < 0 Then TepeSinir = 1
 
 
                 If RandomRadio.Checked = True Then
@@ -121,10 +121,10 @@ Public Class CarpimTablosu
                     Dim Rsayi As New Random
 
                     'Dim oluştur ve bir sayı ata
-                    Dim SolSayi As Integer = Rsayi.Next(0, Tamam_1)
+                    Dim SolSayi As Integer = Rsayi.Next(0, SolSinir)
 
                     'Tekrar oluştur ve bir sayı ata
-                    Dim TepeSayi As Integer = Rsayi.Next(0, Tamam_2)
+                    Dim TepeSayi As Integer = Rsayi.Next(0, TepeSinir)
 
                     MesajForm.Location = New Point(SolSayi, TepeSayi)
                 End If
@@ -135,10 +135,10 @@ Public Class CarpimTablosu
                     Dim Rsayi As New Random
 
                     'Dim oluştur ve bir sayı ata
-                    Dim SolSayi As Integer = CInt(Tamam_1 / 2)
+                    Dim SolSayi As Integer = CInt(SolSinir / 2)
 
                     'Tekrar oluştur ve bir sayı ata
-                    Dim TepeSayi As Integer = CInt(Tamam_2 / 2)
+                    Dim TepeSayi As Integer = CInt(TepeSinir / 2)
 
                     MesajForm.Location = New Point(SolSayi, TepeSayi)
                 End If
@@ -149,9 +149,9 @@ Public Class CarpimTablosu
                     Dim Rsayi As New Random
 
                     'Dim oluştur ve bir sayı ata
-                    Dim SolSayi As Integer = Tamam_1
+                    Dim SolSayi As Integer = SolSinir
                     ' Lifts the pop-up 30 pixels above the bottom of the screen.
-                    Dim TepeSayi As Integer = Tamam_2 - 30
+                    Dim TepeSayi As Integer = TepeSinir - 30
 
                     MesajForm.Location = New Point(SolSayi, TepeSayi)
                 End If
