@@ -215,7 +215,7 @@ devam:
         Me.WindowState = FormWindowState.Normal
 
     End Sub
-    Private Sub CarpimTablosu_Paint(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Resize
+    Private Sub CarpimTablosu_Resize(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Resize
         If Me.WindowState = FormWindowState.Minimized Then
             Me.Hide()
         End If
@@ -232,7 +232,7 @@ devam:
     Private Sub DurdurButonu_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles DurdurButonu.MouseEnter
         ToolStripStatusLabel1.Text = "İşlem Durdurulsun!"
     End Sub
-    Private Sub Toplamalar_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles BirinciKutu.MouseEnter
+    Private Sub BirinciKutu_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles BirinciKutu.MouseEnter
         ToolStripStatusLabel1.Text = "Toplamalardan seçim yap!"
     End Sub
     Private Sub BaslaButonu_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles BaslaButonu.MouseLeave
