@@ -102,7 +102,7 @@ Public Class CarpimTablosu
                 ' tick still uses the interval already set (200 at first).
                 Timer1.Interval = CInt(HizNud.Value)
                 Timer2.Interval = CInt(BeklemeNud.Value * 1000)
-                MesajForm.MesajTexto.Text = Mesajlar.Item(Sayac).ToString
+                MesajForm.MesajTexto.Text = Mesajlar.Item(Sayac)
                 MesajForm.MesajTexto.Font = FontDialog1.Font
                 MesajForm.MesajTexto.ForeColor = ColorDialog1.Color
 
@@ -131,9 +131,6 @@ Public Class CarpimTablosu
 
                 If OrtadanRadio.Checked = True Then
                     'Aynı işlemi burada yaparız :)
-                    'Random sınıfından bir Dim oluştur ve ata (Rsayi)
-                    Dim Rsayi As New Random
-
                     'Dim oluştur ve bir sayı ata
                     Dim SolSayi As Integer = CInt(SolSinir / 2)
 
@@ -145,9 +142,6 @@ Public Class CarpimTablosu
 
                 If AltaRadio.Checked = True Then
                     'Aynı işlemi burada yaparız :)
-                    'Random sınıfından bir Dim oluştur ve ata (Rsayi)
-                    Dim Rsayi As New Random
-
                     'Dim oluştur ve bir sayı ata
                     Dim SolSayi As Integer = SolSinir
                     ' Lifts the pop-up 30 pixels above the bottom of the screen.
